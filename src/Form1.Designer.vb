@@ -325,6 +325,7 @@ Partial Class Form1
         Me.LinkLabel1.TabIndex = 11
         Me.LinkLabel1.TabStop = True
         Me.LinkLabel1.Text = "beispiel.example"
+        Me.LinkLabel1.Links(0).LinkData = "http://" & Me.LinkLabel1.Text
         '
         'Form1
         '
