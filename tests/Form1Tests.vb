@@ -27,8 +27,8 @@ Public Class Form1Tests
         CType(Form.Controls(button), Button).PerformClick()
     End Sub
 
-    Private Function Lines(file As String) As String()
-        Return System.IO.File.ReadAllLines(Path.Combine(Ziel, file))
+    Private Function Lines(name As String) As String()
+        Return File.ReadAllLines(Path.Combine(Ziel, name))
     End Function
 
     <Fact>
