@@ -31,7 +31,7 @@ Namespace Global.Microsoft.Win32.TaskScheduler
     End Class
 
     Public Class TaskFolder
-        Public Shared ReadOnly Property Folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "Tasks")
+        Private Shared ReadOnly Folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "Tasks")
 
         Public Sub RegisterTaskDefinition(path As String, definition As TaskDefinition)
             Dim lines As New List(Of String) From {"Description: " & definition.RegistrationInfo.Description}
