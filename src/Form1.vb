@@ -48,25 +48,27 @@ Public Class Form1
             netuse="net use u: " + mtbxRemote.Text +" /user:" + mtbxBenutzer.Text + " " +mtbxKennwort.Text
         End if
 
-        Dim info As Byte() = New UTF8Encoding(True).GetBytes("sqlcmd -S """ & tbxSQLServer.Text & """ -E -i " & mtbxlokal.Text & "\vollBackup.sql -o " & mtbxlokal.Text & "\SQL_Backup\vollBackup.txt" & vbNewLine & "sqlcmd -S """ & tbxSQLServer.Text & """ -E -i " & mtbxlokal.Text & "\checkdb.sql -o " & mtbxlokal.Text & "\SQL_Backup\Checkdb.txt" & vbNewLine & vbNewLine & "REM Zeitstempel erzeugen" & vbNewLine & vbNewLine & "For /f ""tokens=1-4 delims=. "" %%i in (""%date%"") do (" & vbNewLine & "set day=%%i" & vbNewLine & "set month=%%j" & vbNewLine & "Set year=%%k" & vbNewLine & ")" & vbNewLine & vbNewLine & "For /f ""tokens=1-4 delims=.:, "" %%i in (""%time%"") do (" & vbNewLine & "set hour=%%i" & vbNewLine & "set minute=%%j" & vbNewLine & "set second=%%k" & vbNewLine & "set hundredth=%%l" & vbNewLine & ")" & vbNewLine & vbNewLine & "ren " & mtbxlokal.Text & "\SQL_Backup\vollBackup.txt FullBackup-%year%-%month%-%day%-%hour%-%minute%.txt" & vbNewLine & "ren " & mtbxlokal.Text & "\SQL_Backup\Checkdb.txt checkdb-%year%-%month%-%day%-%hour%-%minute%.txt" & vbNewLine & "cd """ & mtbxlokal.Text & """" & vbNewLine & "ren SQL_Backup SQL_Backup-%year%-%month%-%day%-%hour%-%minute%" & vbNewLine & netuse & vbNewLine & "robocopy SQL_Backup-%year%-%month%-%day%-%hour%-%minute% U:\SQL-Backup\SQL_Backup-%year%-%month%-%day%-%hour%-%minute% /mov" & vbNewLine & "net use U: /delete" & vbNewLine & "for /F %%I IN ('dir /AD /b /s " & mtbxlokal.Text & "\') DO rd %%I" & vbNewLine & "for /f %%i in ('dir /ad /o-d /b " & mtbxlokal.Text & "\ ^|more +14') do rd /s /q " & mtbxlokal.Text & "\%%i")
+        Dim info As Byte() = New UTF8Encoding(True).GetBytes("sqlcmd -S """ & tbxSQLServer.Text & """ -E -i """ & mtbxlokal.Text & "\vollBackup.sql"" -o """ & mtbxlokal.Text & "\SQL_Backup\vollBackup.txt""" & vbNewLine & "sqlcmd -S """ & tbxSQLServer.Text & """ -E -i """ & mtbxlokal.Text & "\checkdb.sql"" -o """ & mtbxlokal.Text & "\SQL_Backup\Checkdb.txt""" & vbNewLine & vbNewLine & "REM Zeitstempel erzeugen" & vbNewLine & vbNewLine & "For /f ""tokens=1-4 delims=. "" %%i in (""%date%"") do (" & vbNewLine & "set day=%%i" & vbNewLine & "set month=%%j" & vbNewLine & "Set year=%%k" & vbNewLine & ")" & vbNewLine & vbNewLine & "For /f ""tokens=1-4 delims=.:, "" %%i in (""%time%"") do (" & vbNewLine & "set hour=%%i" & vbNewLine & "set minute=%%j" & vbNewLine & "set second=%%k" & vbNewLine & "set hundredth=%%l" & vbNewLine & ")" & vbNewLine & vbNewLine & "ren """ & mtbxlokal.Text & "\SQL_Backup\vollBackup.txt"" FullBackup-%year%-%month%-%day%-%hour%-%minute%.txt" & vbNewLine & "ren """ & mtbxlokal.Text & "\SQL_Backup\Checkdb.txt"" checkdb-%year%-%month%-%day%-%hour%-%minute%.txt" & vbNewLine & "cd /d """ & mtbxlokal.Text & """" & vbNewLine & "ren SQL_Backup SQL_Backup-%year%-%month%-%day%-%hour%-%minute%" & vbNewLine & netuse & vbNewLine & "robocopy SQL_Backup-%year%-%month%-%day%-%hour%-%minute% U:\SQL-Backup\SQL_Backup-%year%-%month%-%day%-%hour%-%minute% /mov" & vbNewLine & "net use U: /delete" & vbNewLine & "for /F ""delims="" %%I IN ('dir /AD /b /s """ & mtbxlokal.Text & "\""') DO rd ""%%I""" & vbNewLine & "for /f %%i in ('dir /ad /o-d /b """ & mtbxlokal.Text & "\"" ^|more +14') do rd /s /q """ & mtbxlokal.Text & "\%%i""")
         fs.Write(info, 0, info.Length)
         fs.Close()
 
         Dim fs2 As FileStream = File.Create(SQLDateie)
         For Each DB As String In RichTextBox1.Lines
+            If String.IsNullOrWhiteSpace(DB) Then Continue For
             Dim info2 As Byte() = New UTF8Encoding(True).GetBytes("BACKUP DATABASE [" & DB.Replace("]", "]]") & "] TO DISK='" & (mtbxlokal.Text & "\SQL_Backup\" & DB & ".bak").Replace("'", "''") & "' WITH INIT, NAME = N'SQL Vollsicherung'" + vbNewLine)
             fs2.Write(info2, 0, info2.Length)
         Next
         fs2.Close()
 
         Dim fs3 As FileStream = File.Create(Pfad & "\start.sql.backup.bat")
-        Dim info3 As Byte() = New UTF8Encoding(True).GetBytes("mkdir " & mtbxlokal.Text & "\SQL_Backup" & vbNewLine & mtbxlokal.Text & "\vollbackup.bat" & vbNewLine)
+        Dim info3 As Byte() = New UTF8Encoding(True).GetBytes("mkdir """ & mtbxlokal.Text & "\SQL_Backup""" & vbNewLine & """" & mtbxlokal.Text & "\vollbackup.bat""" & vbNewLine)
         fs3.Write(info3, 0, info3.Length)
         fs3.Close()
 
         'Erzeugung der CheckDB - Statements
         Dim fs4 As FileStream = File.Create(Pfad & "\checkdb.sql")
         For Each DB As String In RichTextBox1.Lines
+            If String.IsNullOrWhiteSpace(DB) Then Continue For
             Dim info4 As Byte() = New UTF8Encoding(True).GetBytes("USE [" & DB.Replace("]", "]]") & "] ;" & vbNewLine & "DBCC CHECKDB;" + vbNewLine)
             fs4.Write(info4, 0, info4.Length)
         Next

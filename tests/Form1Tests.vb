@@ -6,7 +6,7 @@ Public Class Form1Tests
     Implements IDisposable
 
     Private Shared ReadOnly TaskFile As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "Tasks", "SQL-Backup")
-    Private ReadOnly Ziel As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private ReadOnly Ziel As String = Path.Combine(Path.GetTempPath(), "SQL Sicherung " & Path.GetRandomFileName())
     Private ReadOnly Form As New Form1
 
     Public Sub New()
@@ -36,11 +36,12 @@ Public Class Form1Tests
         Click("btnScript")
 
         Dim bat = Lines("vollbackup.bat")
-        Assert.Equal("sqlcmd -S ""SRV\SQLEXPRESS"" -E -i " & Ziel & "\vollBackup.sql -o " & Ziel & "\SQL_Backup\vollBackup.txt", bat(0))
+        Assert.Equal("sqlcmd -S ""SRV\SQLEXPRESS"" -E -i """ & Ziel & "\vollBackup.sql"" -o """ & Ziel & "\SQL_Backup\vollBackup.txt""", bat(0))
+        Assert.Contains("for /F ""delims="" %%I IN ('dir /AD /b /s """ & Ziel & "\""') DO rd ""%%I""", bat)
         Assert.Contains("net use u: \\nas\backup", bat)
         Assert.Equal({"BACKUP DATABASE [Kanzlei] TO DISK='" & Ziel & "\SQL_Backup\Kanzlei.bak' WITH INIT, NAME = N'SQL Vollsicherung'",
                       "BACKUP DATABASE [Ak]]te's] TO DISK='" & Ziel & "\SQL_Backup\Ak]te''s.bak' WITH INIT, NAME = N'SQL Vollsicherung'"}, Lines("vollbackup.sql"))
-        Assert.Equal({"mkdir " & Ziel & "\SQL_Backup", Ziel & "\vollbackup.bat"}, Lines("start.sql.backup.bat"))
+        Assert.Equal({"mkdir """ & Ziel & "\SQL_Backup""", """" & Ziel & "\vollbackup.bat"""}, Lines("start.sql.backup.bat"))
         Assert.Equal({"USE [Kanzlei] ;", "DBCC CHECKDB;", "USE [Ak]]te's] ;", "DBCC CHECKDB;"}, Lines("checkdb.sql"))
 
         Dim ohneAnmeldung = CType(Form.Controls("MaterialCheckBox1"), CheckBox)
@@ -69,7 +70,7 @@ Public Class Form1Tests
     Public Sub AllesErstellen_WritesTheScriptsAndRegistersTheTask()
         Click("MaterialFlatButton1")
 
-        Assert.Equal({"mkdir " & Ziel & "\SQL_Backup", Ziel & "\vollbackup.bat"}, Lines("start.sql.backup.bat"))
+        Assert.Equal({"mkdir """ & Ziel & "\SQL_Backup""", """" & Ziel & "\vollbackup.bat"""}, Lines("start.sql.backup.bat"))
         Assert.Contains("ExecAction: Path=" & Ziel & "\start.sql.backup.bat; Arguments=; WorkingDirectory=", File.ReadAllLines(TaskFile))
     End Sub
 
