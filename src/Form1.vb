@@ -12,7 +12,7 @@ Public Class Form1
             Dim task As TaskDefinition = ts.NewTask
             task.RegistrationInfo.Description = "Startet das SQL Backup."
 
-            Dim wt As New WeeklyTrigger (1,1)
+            Dim wt As New WeeklyTrigger(DaysOfTheWeek.Sunday, 1)
 
             wt.DaysOfWeek = DaysOfTheWeek.Monday Or _
                 DaysOfTheWeek.Tuesday Or _
